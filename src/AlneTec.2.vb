@@ -1,0 +1,4 @@
+Partial Public Class AlneTec
+    Inherits System.Windows.Forms.Form
+
+End Class
