@@ -269,7 +269,7 @@ Partial Public Class AlneTec
     'timer
     Private Sub Timer2_Tick(sender As Object, e As EventArgs) Handles Timer2.Tick
         mesajkontrol()
-        If metotlar.DisIpGetir() = True Then
+        If metotlar.DisIpGetir() <> "" Then
             durum.Text = "Bağlantı sağlandı."
             PictureBox3.Visible = True
             PictureBox2.Visible = False

@@ -46,6 +46,14 @@ Partial Friend NotInheritable Class MySettings
             Return defaultInstance
         End Get
     End Property
+
+    <Global.System.Configuration.ApplicationScopedSettingAttribute(), _
+     Global.System.Configuration.DefaultSettingValueAttribute("http://localhost:8081/")> _
+    Public ReadOnly Property ipservis() As String
+        Get
+            Return CType(Me("ipservis"), String)
+        End Get
+    End Property
 End Class
 End Namespace
 Namespace My

@@ -1,4 +1,0 @@
-Partial Public Class AlneTec
-    Inherits System.Windows.Forms.Form
-
-End Class
