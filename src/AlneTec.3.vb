@@ -15,6 +15,60 @@ Partial Public Class AlneTec
     Public Shared personel_id As String = Nothing
     Public Shared personel_adsoyad As String = Nothing
 
+    Private Sub AlneTec_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        Try
+            sorgu = New MySqlCommand("Select adi,soyadi,tc,statu,telefon,son_giris From kullanici Where id=@id", baglanti)
+            sorgu.Parameters.AddWithValue("@id", giris.per_id)
+            baglanti.Open()
+            oku = sorgu.ExecuteReader
+            If oku.Read Then
+                adi.Text = oku("adi").ToString
+                soyadi.Text = oku("soyadi").ToString
+                tc.Text = oku("tc").ToString
+                depart.Text = oku("statu").ToString
+                tel.Text = oku("telefon").ToString
+                son_giris.Text = oku("son_giris").ToString
+            End If
+            oku.Close()
+            son_giriş()
+            baglanti.Close()
+            müsteri_bilgi()
+            If DataGridView1.Rows(0).Cells("per_id").Value = False Then
+                uyarı.ForeColor = Color.DarkRed
+                uyarı.Text = "Sistemde kayıtlı müşteri bilgileriniz bulunmamaktadır."
+            Else
+                uyarı.Text = "Stabil"
+                uyarı.ForeColor = Color.LimeGreen
+            End If
+            adap.SelectCommand = New MySqlCommand("Select id,adisoyadi From kullanici", baglanti)
+            doldur = New DataTable
+            adap.Fill(doldur)
+            For Each combo As ComboBox In {Combo_per, combo_satis}
+                combo.ValueMember = "id"
+                combo.DisplayMember = "adisoyadi"
+                combo.DataSource = doldur.Copy()
+            Next
+        Catch ex As Exception
+            baglanti.Close()
+            MessageBox.Show("Sistemde " & ex.Message & " hatası oluştu. Ar-Ge Departmanı ile iletişime geçiniz.", "Bilgilendirme", MessageBoxButtons.OK, MessageBoxIcon.Error)
+        End Try
+        Timer1.Start()
+        Timer2.Start()
+        BackgroundWorker1.RunWorkerAsync()
+    End Sub
+
+    Private Sub Timer1_Tick(sender As Object, e As EventArgs) Handles Timer1.Tick
+        saat.Text = Date.Now.ToLongTimeString
+    End Sub
+
+    Private Sub cikis_Click(sender As Object, e As EventArgs) Handles cikis.Click
+        Me.Close()
+    End Sub
+
+    Private Sub AlneTec_FormClosed(sender As Object, e As FormClosedEventArgs) Handles Me.FormClosed
+        Application.Exit()
+    End Sub
+
     ''' <summary>
     ''' Records the login time and address for the user whose tc is giris.tc. The command is run
     ''' without opening baglanti, so the connection must already be open when this is called.
