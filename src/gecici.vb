@@ -1,7 +1,5 @@
 ' TEMPORARY placeholders so the build compiles while the real forms are written; each helper removes its own part.
 Partial Public Class AlneTec
-    Private Sub InitializeComponent()
-    End Sub
     Public Sub mesajkontrol()
     End Sub
     Public Sub ayar_giris_bilgileri()
