@@ -58,6 +58,15 @@ Public MustInherit Class Ortak
         t.Start()
     End Sub
 
+    ''' <summary>Runs the message loop for the given milliseconds, so timers and workers can finish.</summary>
+    Protected Shared Sub Pompala(ms As Integer)
+        Dim son As Date = Date.Now.AddMilliseconds(ms)
+        Do While Date.Now < son
+            Application.DoEvents()
+            Threading.Thread.Sleep(20)
+        Loop
+    End Sub
+
     Protected Shared Function Kapat(sonuc As DialogResult) As Action(Of Form)
         Return Sub(f) f.DialogResult = sonuc
     End Function
