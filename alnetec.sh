@@ -20,6 +20,18 @@ if [ -z "$DISPLAY" ]; then
   export DISPLAY=:99
 fi
 dotnet build stubs -v q -nologo
+# SMTP stand-in on mail.posta.example:587 with a trusted certificate; each mail lands in /tmp/alnetec/posta.
+p=/tmp/alnetec
+if [ ! -f $p/posta.pfx ]; then
+  mkdir -p $p
+  openssl req -x509 -newkey rsa:2048 -nodes -days 3650 -keyout $p/posta.key -out $p/posta.pem -subj /CN=mail.posta.example -addext subjectAltName=DNS:mail.posta.example 2>/dev/null
+  openssl pkcs12 -export -legacy -in $p/posta.pem -inkey $p/posta.key -out $p/posta.pfx -passout pass:
+  cp $p/posta.pem /usr/local/share/ca-certificates/alnetec-posta.crt
+  update-ca-certificates >/dev/null
+  cert-sync /etc/ssl/certs/ca-certificates.crt >/dev/null
+fi
+grep -q mail.posta.example /etc/hosts || echo '127.0.0.1 mail.posta.example' >> /etc/hosts
+: 2>/dev/null </dev/tcp/127.0.0.1/587 || (mono stubs/bin/Debug/net48/stubs.exe smtp 587 $p/posta.pfx $p/posta >>$p/smtp.log 2>&1 &)
 if [ "$1" = test ]; then
   dotnet build tests -v q -nologo
   cd tests/bin/Debug/net48

@@ -148,6 +148,31 @@ Partial Public Class AlneTec
             End If
         End If
     End Sub
+    Public Sub ayar_giris_bilgileri()
+        ayar_tablo(DataGridgiris_bilgi, "Select son_giris,ipadresi From kullanici Where id=@id")
+    End Sub
+    Public Sub ayar_personel_bilgileri()
+        ayar_tablo(DataGridkisisel, "Select tc,adi,soyadi,dogumyili,telefon,web,email,statu,statukonum From kullanici Where id=@id")
+    End Sub
+    Sub ayar_tablo(tablo As DataGridView, sql As String)
+        Try
+            sorgu = New MySqlCommand(sql, baglanti)
+            sorgu.Parameters.AddWithValue("@id", giris.per_id)
+            adap = New MySqlDataAdapter
+            doldur = New DataTable
+            adap.SelectCommand = sorgu
+            adap.Fill(doldur)
+            tablo.DataSource = doldur
+        Catch ex As Exception
+            MessageBox.Show("Sistemde " + ex.Message + " hatası oluştu. Ar-Ge Departmanı ile iletişime geçiniz.", "Bilgilendirme", MessageBoxButtons.OK, MessageBoxIcon.Error)
+        End Try
+    End Sub
+    Private Sub TabControl1_SelectedIndexChanged(sender As Object, e As EventArgs) Handles TabControl1.SelectedIndexChanged
+        If TabControl1.SelectedTab Is TabPage9 And Panel9.Enabled = False Then
+            ayaronay.ShowDialog()
+            ayaronay.Dispose()
+        End If
+    End Sub
     'yetkili yönetimi
     Sub statükonumgetir()
         Try

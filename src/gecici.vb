@@ -2,10 +2,6 @@
 Partial Public Class AlneTec
     Public Sub mesajkontrol()
     End Sub
-    Public Sub ayar_giris_bilgileri()
-    End Sub
-    Public Sub ayar_personel_bilgileri()
-    End Sub
 End Class
 Public Class müs_düzenle
     Inherits Form

@@ -108,7 +108,7 @@ Public Class kisisel
         OpenFileDialog1.FileName = "Dosya Seçiniz"
         ' This relies on BilgilerimiGetir having set resim. The picture path is the working
         ' directory, then \personel\, then the stored file name.
-        PictureBox1.Load(System.IO.Directory.GetCurrentDirectory & "\personel\" & resim)
+        PictureBox1.Load(Path.Combine(System.IO.Directory.GetCurrentDirectory, "personel", resim))
         ip.Text = metotlar.DisIpGetir()
     End Sub
 
