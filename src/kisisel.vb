@@ -107,7 +107,7 @@ Public Class kisisel
         OpenFileDialog1.Filter = "Image Files (*.bmp, *.jpg,*.png)|*.bmp;*.jpg;*.png;*.jpeg;*.jpe"
         OpenFileDialog1.FileName = "Dosya Seçiniz"
         ' This relies on BilgilerimiGetir having set resim. The picture path is the working
-        ' directory, then \personel\, then the stored file name.
+        ' directory, then the folder personel, then the stored file name.
         PictureBox1.Load(Path.Combine(System.IO.Directory.GetCurrentDirectory, "personel", resim))
         ip.Text = metotlar.DisIpGetir()
     End Sub

@@ -21,6 +21,8 @@ Public Class AnaPencereTestleri
 
     <Fact>
     Sub DurumIpServisineGoreDegisir()
+        ' The test runs its own stand-in on the port of the setting ipservis, in place of one that the start left running.
+        Process.Start("pkill", "-f ""stubs.exe ip""").WaitForExit()
         Dim servis As Process = Process.Start(New ProcessStartInfo("mono", Kok & "/stubs/bin/Debug/net48/stubs.exe ip 8081") With {.UseShellExecute = False})
         Threading.Thread.Sleep(1500)
         Dim ana = GirisYap("11111111111", "1234")
