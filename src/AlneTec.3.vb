@@ -43,10 +43,12 @@ Partial Public Class AlneTec
             adap.SelectCommand = New MySqlCommand("Select id,adisoyadi From kullanici", baglanti)
             doldur = New DataTable
             adap.Fill(doldur)
+            ' Combo_per's handler puts its own table in doldur when its DataSource is set.
+            Dim personel As DataTable = doldur
             For Each combo As ComboBox In {Combo_per, combo_satis}
                 combo.ValueMember = "id"
                 combo.DisplayMember = "adisoyadi"
-                combo.DataSource = doldur.Copy()
+                combo.DataSource = personel.Copy()
             Next
         Catch ex As Exception
             baglanti.Close()
@@ -90,10 +92,15 @@ Partial Public Class AlneTec
     ''' <summary>
     ''' Lists only the customers whose per_id matches the logged-in staff member's per_id.
     ''' </summary>
-    Public Sub müsteri_bilgi()
+    Public Sub müsteri_bilgi(Optional ara As String = Nothing)
         Try
             sorgu = New MySqlCommand("Select per_id,takip_id,firma,sektor,telefon,paket,promosyon From müsteribilgi where per_id=@perid", baglanti)
             sorgu.Parameters.AddWithValue("@perid", giris.per_id)
+            ' From sorgula: only those whose takip_id or firma contains ara; an empty ara keeps them all.
+            If ara IsNot Nothing Then
+                sorgu.CommandText &= " and (takip_id like @ara or firma like @ara)"
+                sorgu.Parameters.AddWithValue("@ara", "%" & ara & "%")
+            End If
             adap.SelectCommand = sorgu
             doldur = New DataTable
             ' A data adapter opens a closed connection for the fill and closes it again, which is
@@ -187,6 +194,33 @@ Partial Public Class AlneTec
             Catch ex As Exception
                 MessageBox.Show("Sistemde " & ex.Message & " hatası oluştu. Ar-Ge Departmanı ile iletişime geçiniz.", "Bilgilendirme", MessageBoxButtons.OK, MessageBoxIcon.Error)
             End Try
+        End If
+    End Sub
+
+    Private Sub yeni_kayit_Click(sender As Object, e As EventArgs) Handles yeni_kayit.Click
+        Group_mus.Enabled = True
+        yeni_kayit.Enabled = False
+        Button1.Enabled = True
+    End Sub
+
+    Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
+        müsteri_kayıt()
+    End Sub
+
+    Private Sub sorgula_Click(sender As Object, e As EventArgs) Handles sorgula.Click
+        müsteri_bilgi(mus_ara.Text)
+    End Sub
+
+    ''' <summary>
+    ''' The Düzenle button (Column1, index 0) of a customer row opens müs_düzenle on that customer; the
+    ''' empty new row has no takip_id. The list is reloaded afterwards to show what was saved.
+    ''' </summary>
+    Private Sub DataGridView1_CellContentClick(sender As Object, e As DataGridViewCellEventArgs) Handles DataGridView1.CellContentClick
+        If e.ColumnIndex = 0 AndAlso e.RowIndex >= 0 AndAlso Not DataGridView1.Rows(e.RowIndex).IsNewRow Then
+            id = DataGridView1.Rows(e.RowIndex).Cells("takip_id").Value.ToString()
+            müs_düzenle.ShowDialog()
+            müs_düzenle.Dispose()
+            müsteri_bilgi()
         End If
     End Sub
 

@@ -7,11 +7,6 @@ Partial Public Class AlneTec
     Public Sub ayar_personel_bilgileri()
     End Sub
 End Class
-Public Class müs_düzenle
-    Inherits Form
-    Friend GroupBox1, GroupBox5, GroupBox6, GroupBox7, GroupBox9, GroupBox10 As New GroupBox
-    Friend DataGridView1 As New DataGridView
-End Class
 Public Class satiskisisel
     Inherits Form
 End Class
