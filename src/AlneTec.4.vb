@@ -149,7 +149,8 @@ Partial Public Class AlneTec
         End If
     End Sub
     'yetkili yönetimi
-    Sub statükonumgetir()
+    Sub statükonumgetir(Optional statükombo As ComboBox = Nothing)
+        If statükombo Is Nothing Then statükombo = ComboBox5
         Try
         baglanti.Open()
         adap = New MySqlDataAdapter
@@ -158,9 +159,9 @@ Partial Public Class AlneTec
         sorgu.Parameters.AddWithValue("@departkodu", statünumara)
         adap.SelectCommand = sorgu
         adap.Fill(ds)
-        ComboBox5.DataSource = ds.Tables(0)
-        ComboBox5.ValueMember = "statukodu"
-        ComboBox5.DisplayMember = "name"
+        statükombo.ValueMember = "statukodu"
+        statükombo.DisplayMember = "name"
+        statükombo.DataSource = ds.Tables(0)
         baglanti.Close()
         Catch ex As Exception
             MessageBox.Show("Sistemde " + ex.Message + " hatası oluştu. Ar-Ge Departmanı ile iletişime geçiniz.", "Bilgilendirme", MessageBoxButtons.OK, MessageBoxIcon.Error)
@@ -195,9 +196,9 @@ Partial Public Class AlneTec
             adap.Fill(doldur)
             ComboBox6.Text = Nothing
             If doldur.Rows.Count > 0 Then
-                ComboBox6.DataSource = doldur
                 ComboBox6.ValueMember = "id"
                 ComboBox6.DisplayMember = "adisoyadi"
+                ComboBox6.DataSource = doldur
                 ComboBox6.Enabled = True
                 Button3YP.Enabled = True
                 Button4YP.Enabled = True
@@ -259,6 +260,55 @@ Partial Public Class AlneTec
             baglanti.Close()
         Else
             MessageBox.Show("Sistemde hata oluştu. Ar-Ge Departmanı ile iletişime geçiniz.", "Bilgilendirme", MessageBoxButtons.OK, MessageBoxIcon.Error)
+        End If
+    End Sub
+    'personel onay
+    Private Sub Button2_onay_Click(sender As Object, e As EventArgs) Handles Button2_onay.Click
+        Try
+            sorgu = New MySqlCommand("Select adi,soyadi,telefon,web,email,son_giris From kullanici Where tc=@tc", baglanti)
+            sorgu.Parameters.AddWithValue("@tc", onay_tc.Text)
+            baglanti.Open()
+            oku = sorgu.ExecuteReader
+            Dim bulundu As Boolean = oku.Read
+            If bulundu Then
+                onay_adi.Text = oku("adi").ToString
+                onay_soyadi.Text = oku("soyadi").ToString
+                onay_telefon.Text = oku("telefon").ToString
+                onay_web.Text = oku("web").ToString
+                onay_email.Text = oku("email").ToString
+                onay_son.Text = oku("son_giris").ToString
+            End If
+            oku.Close()
+            baglanti.Close()
+            If Not bulundu Then
+                MessageBox.Show(onay_tc.Text + " TC kimlik numaralı personel sistemde kayıtlı değildir.", "Bilgilendirme", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
+            End If
+        Catch ex As Exception
+            baglanti.Close()
+            MessageBox.Show("Sistemde " + ex.Message + " hatası oluştu. Ar-Ge Departmanı ile iletişime geçiniz.", "Bilgilendirme", MessageBoxButtons.OK, MessageBoxIcon.Error)
+        End Try
+    End Sub
+    Private Sub ComboBox1_SelectedIndexChanged(sender As Object, e As EventArgs) Handles ComboBox1.SelectedIndexChanged
+        statünumara = {400, 100, 200, 300}(ComboBox1.SelectedIndex)
+        statükonumgetir(ComboBox2)
+    End Sub
+    Private Sub onay_button_Click(sender As Object, e As EventArgs) Handles onay_button.Click
+        sonuc = MessageBox.Show(onay_tc.Text + " TC kimlik numaralı personelin yetkisi " + ComboBox1.Text + " / " + ComboBox2.Text + " olarak kaydedilecektir, işlemi onaylıyor musunuz ?", "İşlem onaylama !!!", MessageBoxButtons.YesNo, MessageBoxIcon.Exclamation, MessageBoxDefaultButton.Button2)
+        If sonuc = DialogResult.Yes Then
+            Try
+                sorgu = New MySqlCommand("update kullanici set statu=@statu,statukodu=@statukodu,statukonum=@statukonum where tc=@tc", baglanti)
+                sorgu.Parameters.AddWithValue("@statu", ComboBox1.Text)
+                sorgu.Parameters.AddWithValue("@statukodu", ComboBox2.SelectedValue)
+                sorgu.Parameters.AddWithValue("@statukonum", ComboBox2.Text)
+                sorgu.Parameters.AddWithValue("@tc", onay_tc.Text)
+                baglanti.Open()
+                sorgu.ExecuteNonQuery()
+                baglanti.Close()
+                MessageBox.Show(onay_tc.Text + " TC kimlik numaralı personelin yetkisi başarıyla kaydedilmiştir.", "İşlem başarılı !!!", MessageBoxButtons.OK, MessageBoxIcon.Information)
+            Catch ex As Exception
+                baglanti.Close()
+                MessageBox.Show("Sistemde " + ex.Message + " hatası oluştu. Ar-Ge Departmanı ile iletişime geçiniz.", "Bilgilendirme", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            End Try
         End If
     End Sub
     'mesaj

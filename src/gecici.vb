@@ -12,16 +12,6 @@ Public Class müs_düzenle
     Friend GroupBox1, GroupBox5, GroupBox6, GroupBox7, GroupBox9, GroupBox10 As New GroupBox
     Friend DataGridView1 As New DataGridView
 End Class
-Public Class satiskisisel
-    Inherits Form
-End Class
-Public Class kisiselyp
-    Inherits Form
-End Class
-Public Class musteriyp
-    Inherits Form
-    Friend GroupBox1 As New GroupBox
-End Class
 Public Class mesajgoster
     Inherits Form
 End Class
