@@ -3,16 +3,6 @@ Partial Public Class AlneTec
     Public Sub mesajkontrol()
     End Sub
 End Class
-Public Class satiskisisel
-    Inherits Form
-End Class
-Public Class kisiselyp
-    Inherits Form
-End Class
-Public Class musteriyp
-    Inherits Form
-    Friend GroupBox1 As New GroupBox
-End Class
 Public Class mesajgoster
     Inherits Form
 End Class
