@@ -35,7 +35,7 @@ Partial Public Class AlneTec
     End Sub
     Private Sub per_button_Click(sender As Object, e As EventArgs) Handles per_button.Click
         If per_DataGridView2.Rows(0).Cells("per_id").Value = False Then
-            MessageBox.Show(combo_satis.Text + " isimli kullanıcının sistemde kayıtlı müşteri bilgileri bulunmamaktadır.", "Bilgilendirme", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
+            MessageBox.Show(Combo_per.Text + " isimli kullanıcının sistemde kayıtlı müşteri bilgileri bulunmamaktadır.", "Bilgilendirme", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
             Exit Sub
         End If
         id = per_DataGridView2.CurrentRow.Cells("takip_id").Value.ToString()
