@@ -20,6 +20,10 @@ Public Class PersonelTestleri
         ana.per_kisisel.PerformClick()
         Assert.Equal("Ayşe Demir", baslik)
         Assert.Equal("22222222222", tc)
+        ana.Combo_per.SelectedValue = 3
+        Yanitla(Kapat(DialogResult.OK))
+        ana.per_button.PerformClick()
+        Assert.Equal("Bilgilendirme: Mehmet Kaya isimli kullanıcının sistemde kayıtlı müşteri bilgileri bulunmamaktadır.", Mesajlar.Last())
     End Sub
 
     <Fact>
