@@ -262,6 +262,19 @@ Partial Public Class AlneTec
         End If
     End Sub
     'mesaj
+    Public Sub mesajkontrol()
+        Dim baglanti As MySqlConnection = veritabani.baglan()
+        Try
+            Dim sorgu As New MySqlCommand("Select count(*) From mesaj Where alici_id=@alici and okundu=0", baglanti)
+            sorgu.Parameters.AddWithValue("@alici", giris.per_id)
+            baglanti.Open()
+            mesajbutton.Text = "Mesajlar (" & sorgu.ExecuteScalar().ToString & ")"
+        Catch ex As Exception
+            MessageBox.Show("Sistemde " & ex.Message & " hatası oluştu. Ar-Ge Departmanı ile iletişime geçiniz.", "Bilgilendirme", MessageBoxButtons.OK, MessageBoxIcon.Error)
+        Finally
+            baglanti.Close()
+        End Try
+    End Sub
     Private Sub mesajbutton_Click(sender As Object, e As EventArgs) Handles mesajbutton.Click
         mesajgoster.ShowDialog()
         mesajgoster.Dispose()

@@ -1,7 +1,5 @@
 ' TEMPORARY placeholders so the build compiles while the real forms are written; each helper removes its own part.
 Partial Public Class AlneTec
-    Public Sub mesajkontrol()
-    End Sub
     Public Sub ayar_giris_bilgileri()
     End Sub
     Public Sub ayar_personel_bilgileri()
@@ -21,13 +19,4 @@ End Class
 Public Class musteriyp
     Inherits Form
     Friend GroupBox1 As New GroupBox
-End Class
-Public Class mesajgoster
-    Inherits Form
-End Class
-Public Class hizlimesaj
-    Inherits Form
-End Class
-Public Class arge
-    Inherits Form
 End Class
