@@ -49,7 +49,6 @@ Partial Class giris
         Me.tcno.MaxLength = 11
         Me.tcno.Name = "tcno"
         Me.tcno.Size = New System.Drawing.Size(160, 20)
-        Me.tcno.TabIndex = 0
         '
         'sifre
         '
@@ -58,13 +57,11 @@ Partial Class giris
         Me.sifre.Name = "sifre"
         Me.sifre.PasswordChar = Global.Microsoft.VisualBasic.ChrW(42)
         Me.sifre.Size = New System.Drawing.Size(160, 20)
-        Me.sifre.TabIndex = 1
         '
         'girisyap
         '
         Me.girisyap.Location = New System.Drawing.Point(180, 64)
         Me.girisyap.Name = "girisyap"
-        Me.girisyap.TabIndex = 2
         Me.girisyap.Text = "Giriş"
         '
         'ErrorProvider1
