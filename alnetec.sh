@@ -35,7 +35,8 @@ grep -q mail.posta.example /etc/hosts || echo '127.0.0.1 mail.posta.example' >> 
 if [ "$1" = test ]; then
   dotnet build tests -v q -nologo
   cd tests/bin/Debug/net48
-  exec mono "$HOME/.nuget/packages/xunit.runner.console/2.9.3/tools/net48/xunit.console.exe" AlneTec.Tests.dll -parallel none
+  paketler=$(dotnet nuget locals global-packages -l | sed 's/^global-packages: //')
+  exec mono "$paketler/xunit.runner.console/2.9.3/tools/net48/xunit.console.exe" AlneTec.Tests.dll -parallel none
 fi
 curl -s localhost:8081 >/dev/null || (mono stubs/bin/Debug/net48/stubs.exe ip 8081 >/dev/null 2>&1 &)
 dotnet build src -v q -nologo
