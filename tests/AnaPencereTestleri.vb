@@ -11,6 +11,8 @@ Public Class AnaPencereTestleri
         Assert.Equal({"20261001", "20261002"}, takipler)
         Assert.Equal("Stabil", ana.uyarı.Text)
         Assert.NotEqual("01.12.2026 09:00:00", Deger("select son_giris from kullanici where id=1"))
+        ana.cikis.PerformClick()
+        Assert.Empty(Application.OpenForms)
     End Sub
 
     <Fact>

@@ -52,6 +52,26 @@ Public Class AyarTestleri
     End Sub
 
     <Fact>
+    Sub SecilenResimGosterilirKayitliIsimReddedilir()
+        Dim yeni As String = IO.Path.Combine(IO.Path.GetTempPath(), "ayse.jpg")
+        IO.File.Copy("personel/personel.jpg", yeni, True)
+        Dim resimVar As Boolean
+        KisiselAc(AyarlariAc(), Sub(f)
+                                    Dim k As kisisel = f
+                                    For Each dosya In {yeni, IO.Path.GetFullPath("personel/personel.jpg")}
+                                        k.PictureBox1.Image = Nothing
+                                        k.OpenFileDialog1.FileName = dosya
+                                        GetType(FileDialog).GetMethod("OnFileOk", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(k.OpenFileDialog1, {New ComponentModel.CancelEventArgs()})
+                                        If dosya = yeni Then resimVar = k.PictureBox1.Image IsNot Nothing
+                                    Next
+                                    k.Close()
+                                End Sub, Kapat(DialogResult.OK))
+        Assert.True(resimVar)
+        Assert.Equal("ayse.jpg", Deger("select resim from kullanici where id=2"))
+        Assert.StartsWith("İşlem Başarısız !!!: Sistemde personel.jpg", Mesajlar.Last())
+    End Sub
+
+    <Fact>
     Sub PostadakiKodEpostayiKaydederYanlisKodKaydetmez()
         Dim kod As String = Nothing, saklanan As Object = Nothing, yanlistaEposta As Object = Nothing
         KisiselAc(AyarlariAc(), Sub(f)

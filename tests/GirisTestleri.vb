@@ -17,4 +17,15 @@ Public Class GirisTestleri
         Assert.Null(giris.per_id)
         Assert.Single(Mesajlar)
     End Sub
+
+    <Fact>
+    Sub BosAlanIsaretlenir()
+        Dim g As New giris()
+        g.Show()
+        g.tcno.Text = "22222222222"
+        g.girisyap.PerformClick()
+        Assert.NotEqual("", g.ErrorProvider1.GetError(g.sifre))
+        Assert.Equal("", g.ErrorProvider1.GetError(g.tcno))
+        Assert.Null(giris.per_id)
+    End Sub
 End Class
