@@ -211,7 +211,7 @@ Public Class kisisel
                 sorgu = New MySqlCommand("Update kullanici Set telefon=@telefon,web=@web,soru=@soru,yanit=@yanit,resim=@resim,ipadresi=@ip Where tc=@tc", baglanti)
                 sorgu.Parameters.AddWithValue("@telefon", tel.Text)
                 sorgu.Parameters.AddWithValue("@web", web.Text)
-                sorgu.Parameters.AddWithValue("@soru", ComboBox_guv.SelectedItem)
+                sorgu.Parameters.AddWithValue("@soru", ComboBox_guv.Text)
                 sorgu.Parameters.AddWithValue("@yanit", yanit.Text)
                 sorgu.Parameters.AddWithValue("@resim", "personel.jpg")
                 sorgu.Parameters.AddWithValue("@ip", ip.Text)

@@ -49,6 +49,7 @@ Public Class AyarTestleri
                                 End Sub, Kapat(DialogResult.Yes), Kapat(DialogResult.OK))
         Assert.Equal("Ayşe", adi)
         Assert.Equal("05550000000", Deger("select telefon from kullanici where id=2"))
+        Assert.Equal("Annenizin dogum yeri", Deger("select soru from kullanici where id=2"))
     End Sub
 
     <Fact>
