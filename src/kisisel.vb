@@ -8,7 +8,9 @@ Public Class kisisel
     Dim baglanti As MySqlConnection = veritabani.baglan()
     Dim sorgu As New MySqlCommand
     Dim oku As MySqlDataReader
-    Dim resim As String
+    Dim resim As String = ""
+    ''' <summary>The address that the stored confirmation code was sent to; onayla saves this one.</summary>
+    Dim onayadres As String
 
     Private Sub openfile_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles openfile.Click
         Try
@@ -38,8 +40,8 @@ Public Class kisisel
                 oku = sorgu.ExecuteReader
 
                 If oku.Read Then
-                    resim = oku("resim").ToString
-                    MessageBox.Show("Sistemde " & resim & " isimde resim kayıtlı, farklı bir isimde resim seciniz...", "İşlem Başarısız !!!", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
+                    Dim kayitli As String = oku("resim").ToString
+                    MessageBox.Show("Sistemde " & kayitli & " isimde resim kayıtlı, farklı bir isimde resim seciniz...", "İşlem Başarısız !!!", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
                 Else
                     ' The reader must be closed before the same connection runs the update below.
                     oku.Close()
@@ -49,6 +51,7 @@ Public Class kisisel
                     Dim DosyaUzantisi As String = Path.GetExtension(ResimYolu)
 
                     Dim streamtanimla As New System.IO.FileStream(ResimYolu, FileMode.Open, FileAccess.Read)
+                    streamtanimla.Close()
                     Dim bmp As Bitmap
                     bmp = New Bitmap(ResimYolu, True)
                     PictureBox1.Image = bmp
@@ -57,6 +60,7 @@ Public Class kisisel
                     sorgu.Parameters.AddWithValue("@resim", OpenFileDialog1.SafeFileName)
                     sorgu.Parameters.AddWithValue("@tc", id)
                     sorgu.ExecuteNonQuery()
+                    resim = OpenFileDialog1.SafeFileName
                 End If
 
             End If
@@ -96,7 +100,7 @@ Public Class kisisel
         Catch ex As Exception
             MessageBox.Show("Sistemde " & ex.Message & " hatası oluştu.Tekrar deneyebilir yada Ar-Ge Departmanı ile iletişime geçebilirsiniz.", "Bilgilendirme", MessageBoxButtons.OK, MessageBoxIcon.Error)
         Finally
-            oku.Close()
+            If oku IsNot Nothing Then oku.Close()
             baglanti.Close()
         End Try
     End Sub
@@ -107,8 +111,9 @@ Public Class kisisel
         OpenFileDialog1.Filter = "Image Files (*.bmp, *.jpg,*.png)|*.bmp;*.jpg;*.png;*.jpeg;*.jpe"
         OpenFileDialog1.FileName = "Dosya Seçiniz"
         ' This relies on BilgilerimiGetir having set resim. The picture path is the working
-        ' directory, then the folder personel, then the stored file name.
-        PictureBox1.Load(Path.Combine(System.IO.Directory.GetCurrentDirectory, "personel", resim))
+        ' directory, then the folder personel, then the stored file name; a missing picture is not shown.
+        Dim resimyolu As String = Path.Combine(System.IO.Directory.GetCurrentDirectory, "personel", resim)
+        If File.Exists(resimyolu) Then PictureBox1.Load(resimyolu)
         ip.Text = metotlar.DisIpGetir()
     End Sub
 
@@ -132,7 +137,7 @@ Public Class kisisel
             'Mail kısmı
             Dim k As New System.Net.Mail.MailMessage()
             Dim g As New System.Net.Mail.SmtpClient()
-            g.Credentials = New System.Net.NetworkCredential("bilgi@posta.example", "SMTP_PASSWORD")
+            g.Credentials = New System.Net.NetworkCredential(My.Settings.smtpkullanici, My.Settings.smtpsifre)
             g.Port = 587
             g.Host = "mail.posta.example"
             g.EnableSsl = True
@@ -153,7 +158,9 @@ Public Class kisisel
             baglanti.Open()
             sorgu.ExecuteNonQuery()
             baglanti.Close()
+            onayadres = Me.email.Text
         Catch ex As Exception
+            baglanti.Close()
             MessageBox.Show("Sistemde " & ex.Message & " hatası oluştu. Ar-Ge Departmanı ile iletişime geçiniz.", "Bilgilendirme", MessageBoxButtons.OK, MessageBoxIcon.Information)
         End Try
         ' These run after the Try whether or not the mail and the update succeeded.
@@ -175,7 +182,7 @@ Public Class kisisel
                 oku.Close()
                 Try
                     sorgu = New MySqlCommand("update kullanici set email=@email,onayemail=@onayemail where tc=@tc", baglanti)
-                    sorgu.Parameters.AddWithValue("@email", email.Text)
+                    sorgu.Parameters.AddWithValue("@email", onayadres)
                     ' The stored code is overwritten with -1 once the e-mail is saved, so the sent
                     ' code no longer matches.
                     sorgu.Parameters.AddWithValue("@onayemail", "-1")
@@ -213,7 +220,7 @@ Public Class kisisel
                 sorgu.Parameters.AddWithValue("@web", web.Text)
                 sorgu.Parameters.AddWithValue("@soru", ComboBox_guv.Text)
                 sorgu.Parameters.AddWithValue("@yanit", yanit.Text)
-                sorgu.Parameters.AddWithValue("@resim", "personel.jpg")
+                sorgu.Parameters.AddWithValue("@resim", resim)
                 sorgu.Parameters.AddWithValue("@ip", ip.Text)
                 sorgu.Parameters.AddWithValue("@tc", id)
                 baglanti.Open()
@@ -221,6 +228,7 @@ Public Class kisisel
                 baglanti.Close()
                 MessageBox.Show("Bilgileriniz güncellenerek, sisteme başarıyla kaydedilmiştir.", "Bilgi güncelleme", MessageBoxButtons.OK, MessageBoxIcon.Information)
             Catch ex As Exception
+                baglanti.Close()
                 MessageBox.Show("Sistemde " & ex.Message & " hatası oluştu. Ar-Ge Departmanı ile iletişime geçiniz.", "Bilgilendirme", MessageBoxButtons.OK, MessageBoxIcon.Error)
             End Try
         End If

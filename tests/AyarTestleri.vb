@@ -5,6 +5,8 @@ Public Class AyarTestleri
 
     <Fact>
     Sub AyarlarDogruSifreyleAcilirYanlislaAcilmaz()
+        ' 9999 is Ahmet's password here, not Ayşe's.
+        Deger("update kullanici set sifre=to_base64(unhex(sha1(to_base64(unhex(md5('9999')))))) where id=1")
         Dim ana = GirisYap("22222222222", "1234")
         Dim yanlistaAcik As Boolean = True
         Yanitla(Sub(f)
@@ -57,19 +59,28 @@ Public Class AyarTestleri
         Dim yeni As String = IO.Path.Combine(IO.Path.GetTempPath(), "ayse.jpg")
         IO.File.Copy("personel/personel.jpg", yeni, True)
         Dim resimVar As Boolean
-        KisiselAc(AyarlariAc(), Sub(f)
-                                    Dim k As kisisel = f
-                                    For Each dosya In {yeni, IO.Path.GetFullPath("personel/personel.jpg")}
-                                        k.PictureBox1.Image = Nothing
-                                        k.OpenFileDialog1.FileName = dosya
-                                        GetType(FileDialog).GetMethod("OnFileOk", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(k.OpenFileDialog1, {New ComponentModel.CancelEventArgs()})
-                                        If dosya = yeni Then resimVar = k.PictureBox1.Image IsNot Nothing
-                                    Next
-                                    k.Close()
-                                End Sub, Kapat(DialogResult.OK))
+        Dim ana = AyarlariAc()
+        KisiselAc(ana, Sub(f)
+                           Dim k As kisisel = f
+                           For Each dosya In {yeni, IO.Path.GetFullPath("personel/personel.jpg")}
+                               k.PictureBox1.Image = Nothing
+                               k.OpenFileDialog1.FileName = dosya
+                               GetType(FileDialog).GetMethod("OnFileOk", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(k.OpenFileDialog1, {New ComponentModel.CancelEventArgs()})
+                               If dosya = yeni Then resimVar = k.PictureBox1.Image IsNot Nothing
+                           Next
+                           k.güncelle.PerformClick()
+                           k.Close()
+                       End Sub, Kapat(DialogResult.OK), Kapat(DialogResult.Yes), Kapat(DialogResult.OK))
         Assert.True(resimVar)
         Assert.Equal("ayse.jpg", Deger("select resim from kullanici where id=2"))
-        Assert.StartsWith("İşlem Başarısız !!!: Sistemde personel.jpg", Mesajlar.Last())
+        Assert.StartsWith("İşlem Başarısız !!!: Sistemde personel.jpg", Mesajlar(2))
+        ' ayse.jpg is not in personel/: kisisel opens again without a picture.
+        Dim adi As String = Nothing
+        KisiselAc(ana, Sub(f)
+                           adi = CType(f, kisisel).ad.Text
+                           f.Close()
+                       End Sub)
+        Assert.Equal("Ayşe", adi)
     End Sub
 
     <Fact>
@@ -86,6 +97,7 @@ Public Class AyarTestleri
                                     k.onay.Text = "yanlis"
                                     k.onayla.PerformClick()
                                     yanlistaEposta = Deger("select email from kullanici where id=2")
+                                    k.email.Text = "baska@alnetec.example"
                                     k.onay.Text = kod
                                     k.onayla.PerformClick()
                                     k.Close()

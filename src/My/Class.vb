@@ -54,6 +54,21 @@ Partial Friend NotInheritable Class MySettings
             Return CType(Me("ipservis"), String)
         End Get
     End Property
+
+    ''' <summary>The account that kisisel sends the e-mail confirmation code with; it is set only in the config file.</summary>
+    <Global.System.Configuration.ApplicationScopedSettingAttribute()> _
+    Public ReadOnly Property smtpkullanici() As String
+        Get
+            Return CType(Me("smtpkullanici"), String)
+        End Get
+    End Property
+
+    <Global.System.Configuration.ApplicationScopedSettingAttribute()> _
+    Public ReadOnly Property smtpsifre() As String
+        Get
+            Return CType(Me("smtpsifre"), String)
+        End Get
+    End Property
 End Class
 End Namespace
 Namespace My
