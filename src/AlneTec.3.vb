@@ -192,6 +192,7 @@ Partial Public Class AlneTec
                     MessageBox.Show("işlem iptal edildi.", "Bilgilendirme !!!", MessageBoxButtons.OK, MessageBoxIcon.Information)
                 End If
             Catch ex As Exception
+                baglanti.Close()
                 MessageBox.Show("Sistemde " & ex.Message & " hatası oluştu. Ar-Ge Departmanı ile iletişime geçiniz.", "Bilgilendirme", MessageBoxButtons.OK, MessageBoxIcon.Error)
             End Try
         End If

@@ -125,15 +125,20 @@ Partial Public Class AlneTec
         End If
         sonuc = MessageBox.Show("Mevcut sifreniz degiştirilecektir, işlemi onaylıyor musunuz ?", "İşlem onaylama !!!", MessageBoxButtons.YesNo, MessageBoxIcon.Exclamation, MessageBoxDefaultButton.Button2)
         If sonuc = DialogResult.Yes Then
-            sorgu = New MySqlCommand("update kullanici set sifre=@sifre where id=@id", baglanti)
-            sorgu.Parameters.AddWithValue("@sifre", hede)
-            sorgu.Parameters.AddWithValue("@id", giris.per_id)
-            baglanti.Open()
-            sorgu.ExecuteNonQuery()
-            baglanti.Close()
-            MessageBox.Show("Sayın " + adi.Text + " " + soyadi.Text + " sifre değişikliği işleminiz başarıyla sonuçlandırılmıştır. AlneTec.com iyi günler diler...", "İşlem başarılı !!!", MessageBoxButtons.OK, MessageBoxIcon.Information, MessageBoxDefaultButton.Button2)
-            ayartexts1.Text = Nothing
-            ayartexts2.Text = Nothing
+            Try
+                sorgu = New MySqlCommand("update kullanici set sifre=@sifre where id=@id", baglanti)
+                sorgu.Parameters.AddWithValue("@sifre", hede)
+                sorgu.Parameters.AddWithValue("@id", giris.per_id)
+                baglanti.Open()
+                sorgu.ExecuteNonQuery()
+                baglanti.Close()
+                MessageBox.Show("Sayın " + adi.Text + " " + soyadi.Text + " sifre değişikliği işleminiz başarıyla sonuçlandırılmıştır. AlneTec.com iyi günler diler...", "İşlem başarılı !!!", MessageBoxButtons.OK, MessageBoxIcon.Information, MessageBoxDefaultButton.Button2)
+                ayartexts1.Text = Nothing
+                ayartexts2.Text = Nothing
+            Catch ex As Exception
+                baglanti.Close()
+                MessageBox.Show("Sistemde " + ex.Message + " hatası oluştu. Ar-Ge Departmanı ile iletişime geçiniz.", "Bilgilendirme", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            End Try
         End If
     End Sub
     'kişisel bilgiler
@@ -189,6 +194,7 @@ Partial Public Class AlneTec
         statükombo.DataSource = ds.Tables(0)
         baglanti.Close()
         Catch ex As Exception
+            baglanti.Close()
             MessageBox.Show("Sistemde " + ex.Message + " hatası oluştu. Ar-Ge Departmanı ile iletişime geçiniz.", "Bilgilendirme", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub
@@ -327,8 +333,12 @@ Partial Public Class AlneTec
                 sorgu.Parameters.AddWithValue("@statukonum", ComboBox2.Text)
                 sorgu.Parameters.AddWithValue("@tc", onay_tc.Text)
                 baglanti.Open()
-                sorgu.ExecuteNonQuery()
+                Dim degisen As Integer = sorgu.ExecuteNonQuery()
                 baglanti.Close()
+                If degisen = 0 Then
+                    MessageBox.Show(onay_tc.Text + " TC kimlik numaralı personel sistemde kayıtlı değildir.", "Bilgilendirme", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
+                    Exit Sub
+                End If
                 MessageBox.Show(onay_tc.Text + " TC kimlik numaralı personelin yetkisi başarıyla kaydedilmiştir.", "İşlem başarılı !!!", MessageBoxButtons.OK, MessageBoxIcon.Information)
             Catch ex As Exception
                 baglanti.Close()
@@ -374,10 +384,12 @@ Partial Public Class AlneTec
         hizlimesaj.Dispose()
     End Sub
     Private Sub BackgroundWorker1_DoWork(sender As Object, e As ComponentModel.DoWorkEventArgs) Handles BackgroundWorker1.DoWork
-        ip.Text = metotlar.DisIpGetir()
+        ' DoWork runs off the UI thread, so the labels are set through Invoke.
+        Dim dis As String = metotlar.DisIpGetir()
+        Invoke(New MethodInvoker(Sub() ip.Text = dis))
         Dim adres() As System.Net.IPAddress = System.Net.Dns.GetHostAddresses(System.Net.Dns.GetHostName())
         For Each ip As System.Net.IPAddress In adres
-            localip.Text = ip.ToString
+            Invoke(New MethodInvoker(Sub() localip.Text = ip.ToString))
         Next
     End Sub
     <Flags>

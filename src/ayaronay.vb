@@ -21,8 +21,9 @@ Public Class ayaronay
                 ErrorProvider1.SetError(TextBox1, "Lütfen mevcut şifrenizi giriniz !!!")
             Else
                 Dim baglanti As MySqlConnection = veritabani.baglan()
-                sorgu = New MySqlCommand("Select sifre From kullanici Where sifre=@sifre ", baglanti)
+                sorgu = New MySqlCommand("Select sifre From kullanici Where sifre=@sifre and id=@id", baglanti)
                 sorgu.Parameters.AddWithValue("@sifre", hash)
+                sorgu.Parameters.AddWithValue("@id", giris.per_id)
                 baglanti.Open()
 
                 oku = sorgu.ExecuteReader

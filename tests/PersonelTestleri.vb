@@ -71,9 +71,12 @@ Public Class PersonelTestleri
         Dim ana = GirisYap("11111111111", "1234")
         ana.TabControl1.SelectedTab = ana.TabPage6
         ana.onay_tc.Text = "55555555555"
-        Yanitla(Kapat(DialogResult.OK))
+        Yanitla(Kapat(DialogResult.OK), Kapat(DialogResult.Yes), Kapat(DialogResult.OK))
         ana.Button2_onay.PerformClick()
-        Assert.Equal({"Bilgilendirme: 55555555555 TC kimlik numaralı personel sistemde kayıtlı değildir."}, Mesajlar)
         Assert.Equal("", ana.onay_adi.Text)
+        ana.ComboBox1.SelectedIndex = 2
+        ana.onay_button.PerformClick()
+        Assert.Equal("Bilgilendirme: 55555555555 TC kimlik numaralı personel sistemde kayıtlı değildir.", Mesajlar(0))
+        Assert.Equal(Mesajlar(0), Mesajlar(2))
     End Sub
 End Class
