@@ -9,7 +9,7 @@ Public Class kisisel
     Dim sorgu As New MySqlCommand
     Dim oku As MySqlDataReader
     Dim resim As String = ""
-    ''' <summary>The address that the stored confirmation code was sent to; onayla saves this one.</summary>
+    ''' <summary>The address that the stored confirmation code was sent to, at first the stored one; onayla saves this one.</summary>
     Dim onayadres As String
 
     Private Sub openfile_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles openfile.Click
@@ -89,6 +89,7 @@ Public Class kisisel
                 tel.Text = oku("telefon").ToString
                 web.Text = oku("web").ToString
                 email.Text = oku("email").ToString
+                onayadres = email.Text
                 ' SelectedText writes into the edit area of these disabled combos. It shows the
                 ' value without needing it in the item list.
                 Combodepart.SelectedText = oku("statu").ToString
