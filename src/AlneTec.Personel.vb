@@ -264,7 +264,7 @@ Partial Public Class AlneTec
             MessageBox.Show("Sistemde " + ex.Message + " hatası oluştu. Ar-Ge Departmanı ile iletişime geçiniz.", "Bilgilendirme", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub
-    Private Sub Button3PN_Click(sender As Object, e As EventArgs) Handles Button3YP.Click
+    Private Sub Button3YP_Click(sender As Object, e As EventArgs) Handles Button3YP.Click
         If DataGridYP.Rows(0).Cells("tc").Value = True Then
             id = DataGridYP.CurrentRow.Cells("id").Value.ToString()
             kisiselyp.ShowDialog()
