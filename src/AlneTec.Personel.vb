@@ -107,16 +107,11 @@ Partial Public Class AlneTec
     End Sub
 
     Private Sub ayarbuttons_Click(sender As Object, e As EventArgs) Handles ayarbuttons.Click
-        Dim a As String = ayartexts2.Text
-        Dim b As String
-
         Dim md5 As MD5 = New MD5CryptoServiceProvider
-        b = Convert.ToBase64String(md5.ComputeHash(Encoding.UTF8.GetBytes(a)))
+        Dim md5Hash As String = Convert.ToBase64String(md5.ComputeHash(Encoding.UTF8.GetBytes(ayartexts2.Text)))
 
-        Dim sou As String = b
-        Dim hede As String
-        Dim x1 As SHA1 = New SHA1CryptoServiceProvider
-        hede = Convert.ToBase64String(x1.ComputeHash(Encoding.UTF8.GetBytes(sou)))
+        Dim sha As SHA1 = New SHA1CryptoServiceProvider
+        Dim hash As String = Convert.ToBase64String(sha.ComputeHash(Encoding.UTF8.GetBytes(md5Hash)))
 
         If ayartexts1.Text = Nothing Or ayartexts2.Text = Nothing Then
             ErrorProvider1.SetError(ayartexts1, "Gerekli alanlar boş geçilemez !!!")
@@ -127,7 +122,7 @@ Partial Public Class AlneTec
         If sonuc = DialogResult.Yes Then
             Try
                 sorgu = New MySqlCommand("update kullanici set sifre=@sifre where id=@id", baglanti)
-                sorgu.Parameters.AddWithValue("@sifre", hede)
+                sorgu.Parameters.AddWithValue("@sifre", hash)
                 sorgu.Parameters.AddWithValue("@id", giris.per_id)
                 baglanti.Open()
                 sorgu.ExecuteNonQuery()

@@ -9,12 +9,10 @@ Public Class ayaronay
 
     Private Sub onay_Click(sender As System.Object, e As System.EventArgs) Handles onay.Click
         Dim sifre As String = TextBox1.Text
-        Dim result As String
         Dim md5 As MD5CryptoServiceProvider = New MD5CryptoServiceProvider
-        Dim cipherText As String = Convert.ToBase64String(md5.ComputeHash(ASCIIEncoding.UTF8.GetBytes(sifre)))
-        result = cipherText
+        Dim md5Hash As String = Convert.ToBase64String(md5.ComputeHash(Encoding.UTF8.GetBytes(sifre)))
         Dim sha As SHA1CryptoServiceProvider = New SHA1CryptoServiceProvider
-        Dim hash As String = Convert.ToBase64String(sha.ComputeHash(ASCIIEncoding.UTF8.GetBytes(result)))
+        Dim hash As String = Convert.ToBase64String(sha.ComputeHash(Encoding.UTF8.GetBytes(md5Hash)))
 
         Try
             If TextBox1.Text = vbNullString Then
