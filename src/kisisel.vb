@@ -36,7 +36,7 @@ Public Class kisisel
                 ' Only the file name without its folder is compared. Two files with the same name
                 ' in different folders count as duplicates.
                 sorgu = New MySqlCommand("select * from kullanici Where resim=@resim", baglanti)
-                sorgu.Parameters.AddWithValue("@resim", OpenFileDialog1.SafeFileName.ToString)
+                sorgu.Parameters.AddWithValue("@resim", OpenFileDialog1.SafeFileName)
                 oku = sorgu.ExecuteReader
 
                 If oku.Read Then
@@ -46,15 +46,7 @@ Public Class kisisel
                     ' The reader must be closed before the same connection runs the update below.
                     oku.Close()
                     TextBox3.Text = OpenFileDialog1.FileName
-                    Dim ResimYolu As String = OpenFileDialog1.FileName
-
-                    Dim DosyaUzantisi As String = Path.GetExtension(ResimYolu)
-
-                    Dim streamtanimla As New System.IO.FileStream(ResimYolu, FileMode.Open, FileAccess.Read)
-                    streamtanimla.Close()
-                    Dim bmp As Bitmap
-                    bmp = New Bitmap(ResimYolu, True)
-                    PictureBox1.Image = bmp
+                    PictureBox1.Image = New Bitmap(OpenFileDialog1.FileName, True)
                     Label23.Visible = False
                     sorgu = New MySqlCommand("update kullanici set resim=@resim where tc=@tc", baglanti)
                     sorgu.Parameters.AddWithValue("@resim", OpenFileDialog1.SafeFileName)
@@ -121,35 +113,34 @@ Public Class kisisel
     Private Sub kodgonder_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles kodgonder.Click
         ' Four random bytes come from the cryptographic generator, so the code cannot be predicted
         ' from the clock.
-        Dim r As New System.Security.Cryptography.RNGCryptoServiceProvider
+        Dim rastgele As New System.Security.Cryptography.RNGCryptoServiceProvider
         Dim kodBaytlari(3) As Byte
         Dim onaykods As String
         Dim yil As String = Date.Now.Year.ToString
-        Dim zaman As System.DateTime = System.DateTime.Now
-        Dim dt As String = zaman.ToString("HH:mm:ss")
-        r.GetBytes(kodBaytlari)
+        Dim saat As String = Date.Now.ToString("HH:mm:ss")
+        rastgele.GetBytes(kodBaytlari)
         ' Mod is applied before CInt so the value fits in an Integer. 0..998998 plus 1000 gives
         ' 1000..999998, which is 4 to 6 digits.
         Dim onaykod As Integer = CInt(BitConverter.ToUInt32(kodBaytlari, 0) Mod 998999UI) + 1000
         ' The code is a four-digit year, then a time such as 14:05:09, then the number. The user
         ' must type it exactly, colons included.
-        onaykods = yil & dt & onaykod.ToString
+        onaykods = yil & saat & onaykod.ToString
         Try
             'Mail kısmı
-            Dim k As New System.Net.Mail.MailMessage()
-            Dim g As New System.Net.Mail.SmtpClient()
-            g.Credentials = New System.Net.NetworkCredential(My.Settings.smtpkullanici, My.Settings.smtpsifre)
-            g.Port = 587
-            g.Host = "mail.posta.example"
-            g.EnableSsl = True
-            k.To.Add(Me.email.Text)
+            Dim posta As New System.Net.Mail.MailMessage()
+            Dim smtp As New System.Net.Mail.SmtpClient()
+            smtp.Credentials = New System.Net.NetworkCredential(My.Settings.smtpkullanici, My.Settings.smtpsifre)
+            smtp.Port = 587
+            smtp.Host = "mail.posta.example"
+            smtp.EnableSsl = True
+            posta.To.Add(Me.email.Text)
 
 
-            k.From = New System.Net.Mail.MailAddress("bilgi@posta.example", "www.alnetec.example")
-            k.IsBodyHtml = True
-            k.Body = "Bilgilerimi güncelle paneli E-Mail onay kodunuz " & onaykods & " olarak belirlenmiştir. Lütfen ilgili alana onay kodunuzu yazarak E-Mail adresi onaylama işlemini gerçekleştirebilirsiniz."
-            k.Subject = "E-Mail onaylama"
-            g.Send(k)
+            posta.From = New System.Net.Mail.MailAddress("bilgi@posta.example", "www.alnetec.example")
+            posta.IsBodyHtml = True
+            posta.Body = "Bilgilerimi güncelle paneli E-Mail onay kodunuz " & onaykods & " olarak belirlenmiştir. Lütfen ilgili alana onay kodunuzu yazarak E-Mail adresi onaylama işlemini gerçekleştirebilirsiniz."
+            posta.Subject = "E-Mail onaylama"
+            smtp.Send(posta)
             MessageBox.Show("E-Mail adresinize, onaylama kodunuz gönderilmiştir. Lütfen onaylama kodunuzu alarak E-Mail adresinizi onaylayınız.", "Bilgilendirme", MessageBoxButtons.OK, MessageBoxIcon.Information)
             ' The code is stored only after Send succeeds. A failed send leaves the previous
             ' onayemail value in place.
