@@ -383,8 +383,8 @@ Partial Public Class AlneTec
         Dim dis As String = metotlar.DisIpGetir()
         Invoke(New MethodInvoker(Sub() ip.Text = dis))
         Dim adres() As System.Net.IPAddress = System.Net.Dns.GetHostAddresses(System.Net.Dns.GetHostName())
-        For Each ip As System.Net.IPAddress In adres
-            Invoke(New MethodInvoker(Sub() localip.Text = ip.ToString))
+        For Each yerel As System.Net.IPAddress In adres
+            Invoke(New MethodInvoker(Sub() localip.Text = yerel.ToString))
         Next
     End Sub
     <Flags>
