@@ -81,7 +81,7 @@ Partial Public Class AlneTec
             ' Default ToString uses the current culture's date format, unlike the fixed formats
             ' used when saving a customer.
             sorgu.Parameters.AddWithValue("@son", Date.Now.ToString)
-            sorgu.Parameters.AddWithValue("@ipadresi", DisIpGetir().ToString)
+            sorgu.Parameters.AddWithValue("@ipadresi", DisIpGetir())
             sorgu.Parameters.AddWithValue("@tc", giris.tc)
             sorgu.ExecuteNonQuery()
         Catch ex As Exception
@@ -118,8 +118,6 @@ Partial Public Class AlneTec
 
 
     Public Sub müsteri_kayıt()
-        Dim tarih As Date = String.Format("{0:dd MMMM yyyy}", Date.Now)
-        Dim saat As Date = String.Format("{0:hh:mm:ss}", Date.Now)
         Dim rnd As New Random
         ' This is the four-digit year followed by Next(1000, 9999), which returns 1000 to 9998.
         ' For example, year digits 2030 and a draw of 4071 give 20304071. The result is always
@@ -162,7 +160,7 @@ Partial Public Class AlneTec
                     sorgu.Parameters.AddWithValue("@promosyon", combo_promosyon.SelectedItem)
                     sorgu.Parameters.AddWithValue("@temsilci", temsilci.Text)
                     sorgu.Parameters.AddWithValue("@dipnot", acıklama.Text)
-                    sorgu.Parameters.AddWithValue("@temsil_tc", giris.tc.ToString)
+                    sorgu.Parameters.AddWithValue("@temsil_tc", giris.tc)
                     ' Date and time are stored as text: day.month.year and 24-hour time, for
                     ' example 14:05:09.
                     sorgu.Parameters.AddWithValue("@kayit_tarih", Date.Now.ToString("dd.MM.yyyy"))
