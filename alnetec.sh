@@ -4,7 +4,6 @@
 #   bash alnetec.sh test   build and run the tests
 set -e
 cd "$(dirname "$0")"
-kok=$(pwd)
 if ! command -v mono >/dev/null || ! command -v mysqld >/dev/null || ! command -v Xvfb >/dev/null; then
   apt-get update
   DEBIAN_FRONTEND=noninteractive apt-get install -y mono-complete mariadb-server xvfb
